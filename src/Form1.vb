@@ -28,8 +28,8 @@ Public Class Form1
         Sep.Add("*"c)
         Sep.Add("+"c)
         Sep.Add(vbCr)
-        Sep.Add(vbCr)
-        Sep.Add(vbCr)
+        Sep.Add(vbLf)
+        Sep.Add(vbTab)
         Sep.Add("<"c)
         Sep.Add(">"c)
         Sep.Add("["c)
@@ -65,6 +65,8 @@ Public Class Form1
         ' The trailing space ensures the last word is followed by a separator, so it gets
         ' collected.
         Dim str As String = txtin.Text & " "
+        ' The hint that the box shows when left empty is not the user's text.
+        If txtin.Text = "متن خود را اینجا درج کنید..." Then str = " "
         Dim n1 As Integer
         Dim tmp1 As String
         Dim Lst As List(Of String)
@@ -101,8 +103,7 @@ Public Class Form1
             ' Sep also serves as the trim set, so any character added in Init both splits words
             ' and is stripped from their ends.
             tmp = tmp.Trim(Sep.ToArray)
-            ' This strips whitespace that is not in Sep, such as the line feed that follows a
-            ' vbCr.
+            ' This strips whitespace that is not in Sep.
             tmp = tmp.Trim
 
             ' Single-character tokens are dropped.

@@ -38,10 +38,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SplitListsUniqueSortedWordsAllTicked()
-        Using form = Shown("zeta alpha, beta. alpha Tag tag x (gamma)" & vbCrLf & "delta")
-            Assert.Equal(New Object() {"alpha", "beta", "delta", "gamma", "tag", "Tag", "zeta"}, form.CHList.Items.Cast(Of Object))
-            Assert.Equal(7, form.CHList.CheckedItems.Count)
-            Assert.Equal("تعداد کلمات : 7", form.Label1.Text)
+        Using form = Shown("zeta alpha, beta. alpha Tag tag x (gamma)" & vbCrLf & "delta" & vbTab & "eta" & vbLf & "theta.")
+            Assert.Equal(New Object() {"alpha", "beta", "delta", "eta", "gamma", "tag", "Tag", "theta", "zeta"}, form.CHList.Items.Cast(Of Object))
+            Assert.Equal(9, form.CHList.CheckedItems.Count)
+            Assert.Equal("تعداد کلمات : 9", form.Label1.Text)
         End Using
     End Sub
 
