@@ -67,27 +67,27 @@ Public Class Form1
         Dim str As String = txtin.Text & " "
         ' The hint that the box shows when left empty is not the user's text.
         If txtin.Text = "متن خود را اینجا درج کنید..." Then str = " "
-        Dim n1 As Integer
-        Dim tmp1 As String
+        Dim start As Integer
+        Dim ch As String
         Dim Lst As List(Of String)
 
 
         Dim word As String
 
 
-        n1 = 0
+        start = 0
         Lst = New List(Of String)
 
         For i = 0 To str.Length
 
-            tmp1 = Mid(str, i + 1, 1)
+            ch = Mid(str, i + 1, 1)
 
-            If IsSep(tmp1) Then
+            If IsSep(ch) Then
 
                 ' The slice runs from the previous separator to this one, inclusive. For example,
                 ' with "ab cd " the slices are "ab " and " cd ". Both ends are trimmed later.
-                word = Mid(str, n1 + 1, i - n1 + 1)
-                n1 = i
+                word = Mid(str, start + 1, i - start + 1)
+                start = i
                 Lst.Add(word)
 
             End If
@@ -174,8 +174,8 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
 
-        Dim Dif As String
-        Dim Chr As String
+        Dim Word As String
+        Dim Separator As String
 
 
         TextBox1.Text = ""
@@ -188,22 +188,22 @@ Public Class Form1
 
                 If TextBox2.Text = "" Then
                     ' An empty separator falls back to a space.
-                    Chr = " "
+                    Separator = " "
                 Else
-                    Chr = TextBox2.Text
+                    Separator = TextBox2.Text
                 End If
 
 
-                For Each Dif In CHList.CheckedItems
+                For Each Word In CHList.CheckedItems
 
-                    TextBox1.Text &= Dif & Chr
+                    TextBox1.Text &= Word & Separator
 
                 Next
 
                 ' This removes the separator after the last item. The guard skips the removal when
                 ' nothing is checked.
-                If TextBox1.Text.Length >= Chr.Length Then
-                    TextBox1.Text = TextBox1.Text.Remove(TextBox1.Text.Length - Chr.Length, Chr.Length)
+                If TextBox1.Text.Length >= Separator.Length Then
+                    TextBox1.Text = TextBox1.Text.Remove(TextBox1.Text.Length - Separator.Length, Separator.Length)
                 End If
 
 
@@ -213,9 +213,9 @@ Public Class Form1
             Case True
                 '  Checked -------------------------
 
-                For Each Dif In CHList.CheckedItems
+                For Each Word In CHList.CheckedItems
 
-                    TextBox1.Text &= Dif & vbNewLine
+                    TextBox1.Text &= Word & vbNewLine
 
                 Next
 
