@@ -133,7 +133,7 @@ Public Class Form1
         Next
 
 
-        Label1.Text = "تعداد کلمات : " & CStr(Words.Count)
+        Label1.Text = "تعداد کلمات : " & Words.Count
 
 
     End Sub
